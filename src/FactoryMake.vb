@@ -293,4 +293,59 @@ Partial Public Class FactoryMake
     Dim Cfg() As Led
     Dim RCfg() As Led
 
+    Private Sub FactoryMake_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Cable = Series(Of Led)(Me, "Cable", 1, 16)
+        IP = Series(Of Label)(Me, "ip", 1, 16)
+        Active = Series(Of Led)(Me, "Enabled", 1, 16)
+        Fwr1 = Series(Of Led)(Me, "Fwr1", 1, 16)
+        Fwr2 = Series(Of Led)(Me, "Fwr2", 1, 16)
+        Cfg = Series(Of Led)(Me, "Cfg", 11, 16)
+        RCable = Series(Of Led)(Me, "RCable", 1, 16)
+        RSetup = Series(Of Led)(Me, "RSetup", 1, 16)
+        RIP = Series(Of Label)(Me, "Rip", 1, 16)
+        RActive = Series(Of Led)(Me, "REnabled", 1, 16)
+        RCfg = Series(Of Led)(Me, "RCfg", 11, 16)
+        serverIP = AppSettings("serverIP")
+        directory502 = AppSettings("directory502")
+        directory503 = AppSettings("directory503")
+    End Sub
+
+    Private Sub bMake_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bMake.Click
+        Make(AppSettings("baseTelIP"), Cable, IP, {Active, Fwr1, Fwr2}, {"enable", "fwr1", "fwr2"}, {"1", directory502, directory503}, Cfg)
+    End Sub
+
+    Private Sub bRPrepare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRPrepare.Click
+        Make(AppSettings("baseRadioIP"), RCable, RIP, {RSetup, RActive}, {"setup", "enable"}, {serverIP, "1"}, RCfg)
+    End Sub
+
+    ''' <summary>
+    ''' Walks ports 1 to 16: Cable green and ip the octet when the port's unit answers, else red; each
+    ''' row green when the unit shows its key with the value wanted, and configs green on config OK.
+    ''' </summary>
+    Private Sub Make(ByVal baseIP As String, ByVal cables() As Led, ByVal ips() As Label, ByVal rows()() As Led, ByVal keys() As String, ByVal values() As String, ByVal configs() As Led)
+        For i = 0 To 15
+            cables(i).Color = Color.Gray
+            configs(i).Color = Color.Gray
+            For Each leds In rows
+                leds(i).Color = Color.Gray
+            Next
+            ips(i).Text = "x"
+            Dim unit As New Telnet()
+            If unit.Connect(baseIP & (11 + i)) Then
+                cables(i).Color = Color.Green
+                ips(i).Text = 11 + i
+                Dim loggedIn As Boolean = unit.Login(AppSettings("user"), AppSettings("pass"), AppSettings("telPrompt"))
+                Dim shown As String = If(loggedIn, unit.Send("show"), "")
+                For r = 0 To rows.Length - 1
+                    rows(r)(i).Color = If(Telnet.Value(shown, keys(r)) = values(r), Color.Green, Color.Red)
+                Next
+                configs(i).Color = If(loggedIn AndAlso unit.Send("config") = "OK", Color.Green, Color.Red)
+            Else
+                cables(i).Color = Color.Red
+            End If
+            unit.Close()
+            Application.DoEvents()
+        Next
+    End Sub
+
 End Class

@@ -85,4 +85,61 @@ Partial Public Class FactoryPrepare
     ''' </summary>
     Private Active() As Led
     Private RActive() As Led
+
+    Private Sub FactoryPrepare_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Cable = Series(Of Led)(Me, "Cable", 1, 16)
+        Setup = Series(Of Led)(Me, "Setup", 1, 16)
+        IP = Series(Of Label)(Me, "ip", 1, 16)
+        Active = Series(Of Led)(Me, "Enabled", 1, 16)
+        Fwr1 = Series(Of Led)(Me, "Fwr1", 1, 16)
+        Fwr2 = Series(Of Led)(Me, "Fwr2", 1, 16)
+        RCable = Series(Of Led)(Me, "RCable", 1, 16)
+        RSetup = Series(Of Led)(Me, "RSetup", 1, 16)
+        RIP = Series(Of Label)(Me, "Rip", 1, 16)
+        RActive = Series(Of Led)(Me, "REnabled", 1, 16)
+        serverIP = AppSettings("serverIP")
+        directory502 = AppSettings("directory502")
+        directory503 = AppSettings("directory503")
+    End Sub
+
+    Private Sub FactoryPrepare_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Escape Then escPressed = True
+    End Sub
+
+    Private Sub bPrepare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bPrepare.Click
+        Prepare(AppSettings("baseTelIP"), Cable, IP, {Setup, Active, Fwr1, Fwr2}, {"setup " & serverIP, "enable", "fwr1 " & directory502, "fwr2 " & directory503})
+    End Sub
+
+    Private Sub bRPrepare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRPrepare.Click
+        Prepare(AppSettings("baseRadioIP"), RCable, RIP, {RSetup, RActive}, {"setup " & serverIP, "enable"})
+    End Sub
+
+    ''' <summary>
+    ''' Walks ports 1 to 16 until Esc: Cable green and ip the octet when the port's unit answers, else
+    ''' red; each row green when the unit answers its command OK, red otherwise.
+    ''' </summary>
+    Private Sub Prepare(ByVal baseIP As String, ByVal cables() As Led, ByVal ips() As Label, ByVal rows()() As Led, ByVal commands() As String)
+        escPressed = False
+        For i = 0 To 15
+            If escPressed Then Exit For
+            cables(i).Color = Color.Gray
+            For Each leds In rows
+                leds(i).Color = Color.Gray
+            Next
+            ips(i).Text = "x"
+            Dim unit As New Telnet()
+            If unit.Connect(baseIP & (11 + i)) Then
+                cables(i).Color = Color.Green
+                ips(i).Text = 11 + i
+                Dim loggedIn As Boolean = unit.Login(AppSettings("user"), AppSettings("pass"), AppSettings("telPrompt"))
+                For r = 0 To rows.Length - 1
+                    rows(r)(i).Color = If(loggedIn AndAlso unit.Send(commands(r)) = "OK", Color.Green, Color.Red)
+                Next
+            Else
+                cables(i).Color = Color.Red
+            End If
+            unit.Close()
+            Application.DoEvents()
+        Next
+    End Sub
 End Class
