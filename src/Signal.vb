@@ -381,4 +381,75 @@ Partial Public Class Signal
     ''' element is unset until stored.
     ''' </summary>
     Dim Radio() As RadioInfo
+
+    Private Sub Signal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        baseRadioIP = AppSettings("baseRadioIP")
+        user = AppSettings("user")
+        pass = AppSettings("pass")
+        telPrompt = AppSettings("telPrompt")
+        ledRed = Color.Red
+        ledYellow = Color.Yellow
+        ledGreen = Color.Lime
+        ledGray = Color.Gray
+        ledDisabled = Color.DarkGray
+        Gauge = Series(Of VLinearGaugeGGYR)(Me, "Gauge", 11, 20)
+        Val = Series(Of Label)(Me, "Val", 11, 20)
+        Near = Series(Of Label)(Me, "Near", 11, 20)
+        Peers = Series(Of Label)(Me, "Peers", 11, 20)
+        Min = Series(Of Label)(Me, "Min", 11, 20)
+        Avg = Series(Of Label)(Me, "Avg", 11, 20)
+        Max = Series(Of Label)(Me, "Max", 11, 20)
+        bp = Series(Of Label)(Me, "sig", 11, 20)
+        Noise = Series(Of Label)(Me, "noise", 11, 20)
+        BitRate = Series(Of Label)(Me, "rate", 11, 20)
+        Quality = Series(Of Label)(Me, "qual", 11, 20)
+        ReDim Radio(19)
+        For i = 0 To 19
+            Radio(i) = New RadioInfo()
+        Next
+        For Each lamp In Series(Of Label)(Me, "L", 11, 20)
+            lamp.BackColor = ledGray
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Starts polling the nodes one after another; a second click, or closing the screen, stops it.
+    ''' </summary>
+    Private Sub bRadioRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRadioRun.Click
+        RadioRunning = Not RadioRunning
+        bRadioRun.Text = If(RadioRunning, "Stop", "Run")
+        Dim lamps() As Label = Series(Of Label)(Me, "L", 11, 20)
+        Do While RadioRunning
+            For i = 0 To 19
+                Dim unit As New Telnet()
+                Dim reply As String = Nothing
+                If unit.Connect(baseRadioIP & (11 + i)) AndAlso unit.Login(user, pass, telPrompt) Then reply = unit.Send("signal")
+                unit.Close()
+                If reply Is Nothing Then
+                    lamps(i).BackColor = ledDisabled
+                Else
+                    Dim snr As Integer = Telnet.Value(reply, "sig") - Telnet.Value(reply, "noise")
+                    Radio(i).Add(snr)
+                    Val(i).Text = snr
+                    Gauge(i).Value = snr
+                    Min(i).Text = Radio(i).Min
+                    Avg(i).Text = Radio(i).Avg
+                    Max(i).Text = Radio(i).Max
+                    Peers(i).Text = Telnet.Value(reply, "peers")
+                    Near(i).Text = Telnet.Value(reply, "near")
+                    Quality(i).Text = Telnet.Value(reply, "quality")
+                    BitRate(i).Text = Telnet.Value(reply, "rate")
+                    Noise(i).Text = Telnet.Value(reply, "noise")
+                    bp(i).Text = Telnet.Value(reply, "sig")
+                    lamps(i).BackColor = If(snr >= 25, ledGreen, If(snr >= 15, ledYellow, ledRed))
+                End If
+                Application.DoEvents()
+                If Not RadioRunning Then Exit Do
+            Next
+        Loop
+    End Sub
+
+    Private Sub Signal_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        RadioRunning = False
+    End Sub
 End Class

@@ -1,10 +1,4 @@
 Public Module FactoryTests
-    Private Function Opened(ByVal name As String) As Object
-        Dim form As Form = Start.Screen(name)
-        form.Show()
-        Return form
-    End Function
-
     Private Sub CheckPorts(ByVal form As Form, ByVal ports As String, ByVal colour As Color, ByVal ParamArray families() As String)
         For Each port In ports.Split(","c)
             For Each family In families

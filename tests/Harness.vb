@@ -17,6 +17,13 @@ Module Harness
         Environment.Exit(If(failed > 0, 1, 0))
     End Sub
 
+    ''' <summary>The screen as Sub Main makes it, shown.</summary>
+    Function Opened(ByVal name As String) As Object
+        Dim form As Form = Start.Screen(name)
+        form.Show()
+        Return form
+    End Function
+
     Sub Check(ByVal condition As Boolean, ByVal what As String)
         If Not condition Then Throw New Exception(what)
     End Sub
