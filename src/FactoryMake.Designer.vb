@@ -480,7 +480,7 @@ Partial Class FactoryMake
         Me.Label46.Name = "Label46"
         Me.Label46.Size = New System.Drawing.Size(68, 13)
         Me.Label46.TabIndex = 287
-        Me.Label46.Text = "169.254.1."
+        Me.Label46.Text = AppSettings("baseTelIP")
         '
         'ip1
         '
@@ -1146,7 +1146,7 @@ Partial Class FactoryMake
         Me.Label39.Name = "Label39"
         Me.Label39.Size = New System.Drawing.Size(68, 13)
         Me.Label39.TabIndex = 287
-        Me.Label39.Text = "169.254.2."
+        Me.Label39.Text = AppSettings("baseRadioIP")
         '
         'Label40
         '

@@ -305,14 +305,14 @@ Partial Class FactoryPrepare
         Row(Me.GroupBox3, 20, cell, Me.Label27, "Port", New Control() {Label25, Label26, Label24, Label23, Label22, Label21, Label20, Label19, Label18, Label17, Label16, Label14, Label15, Label13, Label12, Label11}, 1)
         Row(Me.GroupBox3, 42, cell, Me.Label7, "Cable", Series(Of Control)(Me, "Cable", 1, 16))
         Row(Me.GroupBox3, 68, cell, Me.Label8, "Setup", Series(Of Control)(Me, "Setup", 1, 16))
-        Row(Me.GroupBox3, 94, cell, Me.Label46, "169.254.1.", Series(Of Control)(Me, "ip", 1, 16), , "x")
+        Row(Me.GroupBox3, 94, cell, Me.Label46, AppSettings("baseTelIP"), Series(Of Control)(Me, "ip", 1, 16), , "x")
         Row(Me.GroupBox3, 120, cell, Me.Label9, "Enabled", Series(Of Control)(Me, "Enabled", 1, 16))
         Row(Me.GroupBox3, 146, cell, Me.Label4, "Fwr 1", Series(Of Control)(Me, "Fwr1", 1, 16))
         Row(Me.GroupBox3, 172, cell, Me.Label5, "Fwr 2", Series(Of Control)(Me, "Fwr2", 1, 16))
         Row(Me.GroupBox2, 20, cell, Me.Label42, "Port", New Control() {Label58, Label59, Label57, Label56, Label55, Label54, Label53, Label52, Label51, Label50, Label49, Label47, Label48, Label45, Label44, Label43}, 1)
         Row(Me.GroupBox2, 42, cell, Me.Label41, "Cable", Series(Of Control)(Me, "RCable", 1, 16))
         Row(Me.GroupBox2, 68, cell, Me.Label40, "Setup", Series(Of Control)(Me, "RSetup", 1, 16))
-        Row(Me.GroupBox2, 94, cell, Me.Label39, "169.254.2.", Series(Of Control)(Me, "Rip", 1, 16), , "x")
+        Row(Me.GroupBox2, 94, cell, Me.Label39, AppSettings("baseRadioIP"), Series(Of Control)(Me, "Rip", 1, 16), , "x")
         Row(Me.GroupBox2, 120, cell, Me.Label1, "Enabled", Series(Of Control)(Me, "REnabled", 1, 16))
         '
         'bPrepare, bRPrepare

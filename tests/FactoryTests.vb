@@ -12,13 +12,13 @@ Public Module FactoryTests
         Using form As FactoryPrepare = Opened("FactoryPrepare")
             form.bPrepare.PerformClick()
             CheckPorts(form, "1,2,3", Color.Green, "Cable", "Setup", "Enabled", "Fwr1", "Fwr2")
-            Check(form.ip1.Text = "11" AndAlso form.ip3.Text = "13" AndAlso form.ip4.Text = "x", "ip shows 11, 13 and x: " & form.ip1.Text & form.ip3.Text & form.ip4.Text)
+            Check(form.Label46.Text & form.ip1.Text = "127.0.1.11" AndAlso form.ip3.Text = "13" AndAlso form.ip4.Text = "x", "ip shows 127.0.1.11, 13 and x: " & form.Label46.Text & form.ip1.Text & form.ip3.Text & form.ip4.Text)
             CheckPorts(form, "4,16", Color.Red, "Cable")
             CheckPorts(form, "4,16", Color.Gray, "Setup", "Enabled", "Fwr1", "Fwr2")
             form.bRPrepare.PerformClick()
             CheckPorts(form, "1,4", Color.Green, "RCable", "RSetup", "REnabled")
             CheckPorts(form, "5", Color.Red, "RCable")
-            Check(form.Rip4.Text = "14" AndAlso form.Rip5.Text = "x", "Rip shows 14 and x")
+            Check(form.Label39.Text & form.Rip4.Text = "127.0.2.14" AndAlso form.Rip5.Text = "x", "Rip shows 127.0.2.14 and x: " & form.Label39.Text & form.Rip4.Text)
         End Using
         Dim unit As New Telnet()
         unit.Connect("127.0.1.12")
@@ -52,11 +52,12 @@ Public Module FactoryTests
             CheckPorts(form, "16", Color.Red, "Enabled", "Fwr1", "Fwr2")
             CheckPorts(form, "26", Color.Red, "Cfg")
             CheckPorts(form, "4", Color.Red, "Cable")
-            Check(form.ip4.Text = "x" AndAlso form.ip16.Text = "26", "ip shows x and 26")
+            Check(form.ip4.Text = "x" AndAlso form.Label46.Text & form.ip16.Text = "127.0.1.26", "ip shows x and 127.0.1.26: " & form.Label46.Text & form.ip16.Text)
             form.bRPrepare.PerformClick()
             CheckPorts(form, "1,4", Color.Green, "RCable", "RSetup", "REnabled")
             CheckPorts(form, "11,14", Color.Green, "RCfg")
             CheckPorts(form, "5", Color.Red, "RCable")
+            Check(form.Label39.Text & form.Rip1.Text = "127.0.2.11", "Rip shows 127.0.2.11: " & form.Label39.Text & form.Rip1.Text)
         End Using
     End Sub
 End Module

@@ -24,6 +24,31 @@ Module Harness
         Return form
     End Function
 
+    ''' <summary>
+    ''' Starts the program on screen as Sub Main does and closes the screen while button's walk runs;
+    ''' when the program has not ended ten seconds later, the run fails.
+    ''' </summary>
+    Sub ClosingDuringTheWalkEndsTheProgram(ByVal screen As String, ByVal button As String)
+        Dim ended As Boolean
+        Dim watchdog As New System.Threading.Thread(Sub()
+                                                        System.Threading.Thread.Sleep(10000)
+                                                        If ended Then Return
+                                                        Console.WriteLine("FAILED " & screen & ": closed during the walk, the program did not end")
+                                                        Environment.Exit(1)
+                                                    End Sub) With {.IsBackground = True}
+        Dim clicker As New Timer With {.Interval = 300}
+        AddHandler clicker.Tick, Sub()
+                                     clicker.Stop()
+                                     Dim form As Form = Application.OpenForms(0)
+                                     form.BeginInvoke(New MethodInvoker(AddressOf form.Close))
+                                     CType(form.GetType().GetProperty(button, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form, Nothing), Button).PerformClick()
+                                 End Sub
+        watchdog.Start()
+        clicker.Start()
+        Start.Main({screen})
+        ended = True
+    End Sub
+
     Sub Check(ByVal condition As Boolean, ByVal what As String)
         If Not condition Then Throw New Exception(what)
     End Sub

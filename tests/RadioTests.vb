@@ -27,6 +27,7 @@ Public Module RadioTests
             Check(Shows(form, "Peers11").Text = "5" AndAlso Shows(form, "Near11").Text = "12", "node 11 has 5 peers, 12 nearest")
             Check(Shows(form, "L15").BackColor = Color.DarkGray, "node 15 does not answer: " & Shows(form, "L15").BackColor.Name)
         End Using
+        ClosingDuringTheWalkEndsTheProgram("Signal", "bRadioRun")
     End Sub
 
     Public Sub ScanFillsTheNodesThatAnswer()
