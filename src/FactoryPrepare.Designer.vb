@@ -87,6 +87,7 @@ Partial Class FactoryPrepare
     Friend WithEvents Enabled4 As Led
     Friend WithEvents Enabled3 As Led
     Friend WithEvents Enabled2 As Led
+    Friend WithEvents Enabled1 As TUtilCyrelin58Mesh.Led
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()

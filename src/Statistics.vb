@@ -2,6 +2,7 @@
 Partial Public Class Statistics
     Inherits System.Windows.Forms.Form
 
+    'Required by the Windows Form Designer
     ''' <summary>
     ''' Has no initializer here, so it is Nothing until assigned. Any code that disposes it must
     ''' check for Nothing first.

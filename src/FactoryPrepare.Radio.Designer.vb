@@ -1,7 +1,6 @@
 Partial Class FactoryPrepare
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Enabled1 As TUtilCyrelin58Mesh.Led
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents REnabled16 As TUtilCyrelin58Mesh.Led

@@ -1,8 +1,6 @@
 Partial Public Class Statistics
     Inherits System.Windows.Forms.Form
 
-    'Required by the Windows Form Designer
-
     ''' <summary>
     ''' The trailing dot lets a unit's last octet be appended, giving a 169.254.2.x link-local
     ''' address.
