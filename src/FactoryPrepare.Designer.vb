@@ -42,7 +42,7 @@ Partial Class FactoryPrepare
     Friend WithEvents Cable16 As Led
     Friend WithEvents Cable15 As Led
     Friend WithEvents Cable14 As Led
-    Friend WithEvents CAble13 As Led
+    Friend WithEvents Cable13 As Led
     Friend WithEvents Cable12 As Led
     Friend WithEvents Cable11 As Led
     Friend WithEvents Cable10 As Led
@@ -107,7 +107,7 @@ Partial Class FactoryPrepare
         Me.Cable10 = New TUtilCyrelin58Mesh.Led()
         Me.Cable11 = New TUtilCyrelin58Mesh.Led()
         Me.Cable12 = New TUtilCyrelin58Mesh.Led()
-        Me.CAble13 = New TUtilCyrelin58Mesh.Led()
+        Me.Cable13 = New TUtilCyrelin58Mesh.Led()
         Me.Cable14 = New TUtilCyrelin58Mesh.Led()
         Me.Cable15 = New TUtilCyrelin58Mesh.Led()
         Me.Cable16 = New TUtilCyrelin58Mesh.Led()
