@@ -372,7 +372,7 @@ Partial Public Class Signal
     Dim Min() As Label
     Dim Avg() As Label
     Dim Max() As Label
-    Dim bp() As Label
+    Dim SignalLevel() As Label
     Dim Noise() As Label
     Dim BitRate() As Label
     Dim Quality() As Label
@@ -399,7 +399,7 @@ Partial Public Class Signal
         Min = Series(Of Label)(Me, "Min", 11, 20)
         Avg = Series(Of Label)(Me, "Avg", 11, 20)
         Max = Series(Of Label)(Me, "Max", 11, 20)
-        bp = Series(Of Label)(Me, "sig", 11, 20)
+        SignalLevel = Series(Of Label)(Me, "sig", 11, 20)
         Noise = Series(Of Label)(Me, "noise", 11, 20)
         BitRate = Series(Of Label)(Me, "rate", 11, 20)
         Quality = Series(Of Label)(Me, "qual", 11, 20)
@@ -440,7 +440,7 @@ Partial Public Class Signal
                     Quality(i).Text = Telnet.Value(reply, "quality")
                     BitRate(i).Text = Telnet.Value(reply, "rate")
                     Noise(i).Text = Telnet.Value(reply, "noise")
-                    bp(i).Text = Telnet.Value(reply, "sig")
+                    SignalLevel(i).Text = Telnet.Value(reply, "sig")
                     lamps(i).BackColor = If(snr >= 25, ledGreen, If(snr >= 15, ledYellow, ledRed))
                 End If
                 Application.DoEvents()
