@@ -86,7 +86,7 @@ Partial Class FactoryMake
         Me.Label57 = New System.Windows.Forms.Label()
         Me.Label58 = New System.Windows.Forms.Label()
         Me.Label59 = New System.Windows.Forms.Label()
-        Me.bRPrepare = New System.Windows.Forms.Button()
+        Me.bRMake = New System.Windows.Forms.Button()
         Me.RCfg26 = New TUtilCyrelin58Mesh.Led()
         Me.RCfg25 = New TUtilCyrelin58Mesh.Led()
         Me.RCfg24 = New TUtilCyrelin58Mesh.Led()
@@ -934,7 +934,7 @@ Partial Class FactoryMake
         Me.GroupBox2.Controls.Add(Me.RCable1)
         Me.GroupBox2.Controls.Add(Me.Label58)
         Me.GroupBox2.Controls.Add(Me.Label59)
-        Me.GroupBox2.Controls.Add(Me.bRPrepare)
+        Me.GroupBox2.Controls.Add(Me.bRMake)
         Me.GroupBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox2.Location = New System.Drawing.Point(12, 276)
         Me.GroupBox2.Name = "GroupBox2"
@@ -1386,15 +1386,15 @@ Partial Class FactoryMake
         Me.Label59.Text = "2"
         Me.Label59.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'bRPrepare
+        'bRMake
         '
-        Me.bRPrepare.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bRPrepare.Location = New System.Drawing.Point(204, 172)
-        Me.bRPrepare.Name = "bRPrepare"
-        Me.bRPrepare.Size = New System.Drawing.Size(112, 41)
-        Me.bRPrepare.TabIndex = 232
-        Me.bRPrepare.Text = "Make"
-        Me.bRPrepare.UseVisualStyleBackColor = True
+        Me.bRMake.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bRMake.Location = New System.Drawing.Point(204, 172)
+        Me.bRMake.Name = "bRMake"
+        Me.bRMake.Size = New System.Drawing.Size(112, 41)
+        Me.bRMake.TabIndex = 232
+        Me.bRMake.Text = "Make"
+        Me.bRMake.UseVisualStyleBackColor = True
         '
         'RCfg26
         '

@@ -238,9 +238,9 @@ Partial Public Class FactoryMake
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label59 As System.Windows.Forms.Label
     ''' <summary>
-    ''' bRPrepare and bMake are the only buttons declared on this form.
+    ''' bRMake and bMake are the only buttons declared on this form.
     ''' </summary>
-    Friend WithEvents bRPrepare As System.Windows.Forms.Button
+    Friend WithEvents bRMake As System.Windows.Forms.Button
     Friend WithEvents RCfg26 As TUtilCyrelin58Mesh.Led
     Friend WithEvents RCfg25 As TUtilCyrelin58Mesh.Led
     Friend WithEvents RCfg24 As TUtilCyrelin58Mesh.Led
@@ -314,7 +314,7 @@ Partial Public Class FactoryMake
         Make(AppSettings("baseTelIP"), Cable, IP, {Active, Fwr1, Fwr2}, {"enable", "fwr1", "fwr2"}, {"1", directory502, directory503}, Cfg)
     End Sub
 
-    Private Sub bRPrepare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRPrepare.Click
+    Private Sub bRPrepare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bRMake.Click
         Make(AppSettings("baseRadioIP"), RCable, RIP, {RSetup, RActive}, {"setup", "enable"}, {serverIP, "1"}, RCfg)
     End Sub
 

@@ -53,7 +53,7 @@ Public Module FactoryTests
             CheckPorts(form, "26", Color.Red, "Cfg")
             CheckPorts(form, "4", Color.Red, "Cable")
             Check(form.ip4.Text = "x" AndAlso form.Label46.Text & form.ip16.Text = "127.0.1.26", "ip shows x and 127.0.1.26: " & form.Label46.Text & form.ip16.Text)
-            form.bRPrepare.PerformClick()
+            form.bRMake.PerformClick()
             CheckPorts(form, "1,4", Color.Green, "RCable", "RSetup", "REnabled")
             CheckPorts(form, "11,14", Color.Green, "RCfg")
             CheckPorts(form, "5", Color.Red, "RCable")
